@@ -1,0 +1,13 @@
+Option Explicit On
+
+Public Class NumberListForm
+    Private Sub NumberListForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub NumberListForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Closing is always cancelled; BingoCaller decides how the list is shown or hidden.
+        e.Cancel = True
+        My.Forms.BingoCaller.ShowCalled()
+    End Sub
+End Class
