@@ -2,7 +2,6 @@
 Partial Class BingoCaller
     Inherits System.Windows.Forms.Form
 
-    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.CallLabel = New System.Windows.Forms.Label()
         Me.CallButton = New System.Windows.Forms.Button()
@@ -21,8 +20,6 @@ Partial Class BingoCaller
         Me.ListButton.Name = "ListButton"
         Me.ListButton.Size = New System.Drawing.Size(125, 30)
         Me.ListButton.Text = "Called Numbers"
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 166)
         Me.Controls.Add(Me.CallLabel)
         Me.Controls.Add(Me.CallButton)

@@ -6,7 +6,8 @@ Public Class NumberListForm
     End Sub
 
     Private Sub NumberListForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Closing is always cancelled; BingoCaller decides how the list is shown or hidden.
+        ' A user's close is cancelled; BingoCaller decides how the list is shown or hidden.
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         My.Forms.BingoCaller.ShowCalled()
     End Sub

@@ -24,5 +24,8 @@ Public Class BingoCallerTests
         Assert.False(Forms.NumberListForm.Visible)
         Forms.BingoCaller.ShowCalled()
         Assert.True(Forms.NumberListForm.Visible)
+        Dim list = Forms.NumberListForm
+        Windows.Forms.Application.Exit()
+        Assert.True(list.IsDisposed)
     End Sub
 End Class
